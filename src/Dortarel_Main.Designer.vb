@@ -36,7 +36,7 @@ Partial Class Dortarel_Main
         Me.SystemType = New System.Windows.Forms.Label()
         Me.OS = New System.Windows.Forms.Label()
         Me.Username = New System.Windows.Forms.Label()
-        Me.ComputerName = New System.Windows.Forms.Label()
+        Me.UsernameLabel = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.RamNumber = New System.Windows.Forms.Label()
         Me.RAMMemory = New System.Windows.Forms.Label()
@@ -194,14 +194,14 @@ Partial Class Dortarel_Main
         Me.Username.TabIndex = 6
         Me.Username.Text = "-"
         '
-        'ComputerName
+        'UsernameLabel
         '
-        Me.ComputerName.AutoSize = True
-        Me.ComputerName.Location = New System.Drawing.Point(4, 16)
-        Me.ComputerName.Name = "ComputerName"
-        Me.ComputerName.Size = New System.Drawing.Size(61, 13)
-        Me.ComputerName.TabIndex = 3
-        Me.ComputerName.Text = "Username :"
+        Me.UsernameLabel.AutoSize = True
+        Me.UsernameLabel.Location = New System.Drawing.Point(4, 16)
+        Me.UsernameLabel.Name = "UsernameLabel"
+        Me.UsernameLabel.Size = New System.Drawing.Size(61, 13)
+        Me.UsernameLabel.TabIndex = 3
+        Me.UsernameLabel.Text = "Username :"
         '
         'GroupBox3
         '
@@ -282,7 +282,7 @@ Partial Class Dortarel_Main
         '
         Me.GroupBox2.Controls.Add(Me.PCName)
         Me.GroupBox2.Controls.Add(Me.Label3)
-        Me.GroupBox2.Controls.Add(Me.ComputerName)
+        Me.GroupBox2.Controls.Add(Me.UsernameLabel)
         Me.GroupBox2.Controls.Add(Me.Username)
         Me.GroupBox2.Location = New System.Drawing.Point(295, 64)
         Me.GroupBox2.Name = "GroupBox2"
@@ -516,7 +516,7 @@ Partial Class Dortarel_Main
     Friend WithEvents OS As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents OSName As System.Windows.Forms.Label
-    Friend WithEvents ComputerName As System.Windows.Forms.Label
+    Friend WithEvents UsernameLabel As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Username As System.Windows.Forms.Label
