@@ -9,7 +9,7 @@ Public Class Dortarel_Main
         Username.Text = Environment.UserName
         PCName.Text = Environment.MachineName
         ' Dividing the byte count by 1024 twice gives MB, so 8589934592 bytes shows "8192 MB".
-        RAMMemory.Text = Math.Round((Convert.ToDouble(Val(My.Computer.Info.TotalPhysicalMemory)) / 1024) / 1024, 2) & " MB"
+        RAMMemory.Text = Math.Round((My.Computer.Info.TotalPhysicalMemory / 1024) / 1024, 2) & " MB"
 
     End Sub
 
